@@ -14,21 +14,14 @@ Public Class fMainTests
         End Using
     End Sub
 
-    <Fact>
-    Public Sub ExclamationChoice()
+    <Theory>
+    <InlineData(1, "¡Qué hora es!")>
+    <InlineData(2, "Qué hora es")>
+    Public Sub ChoiceRewrapsOutput(index As Integer, expected As String)
         Using f = Shown()
             f.tbInput.Text = "Qué hora es"
-            f.cbChoice.SelectedIndex = 1
-            Assert.Equal("¡Qué hora es!", f.tbOutput.Text)
-        End Using
-    End Sub
-
-    <Fact>
-    Public Sub DashChoiceKeepsText()
-        Using f = Shown()
-            f.tbInput.Text = "Qué hora es"
-            f.cbChoice.SelectedIndex = 2
-            Assert.Equal("Qué hora es", f.tbOutput.Text)
+            f.cbChoice.SelectedIndex = index
+            Assert.Equal(expected, f.tbOutput.Text)
         End Using
     End Sub
 
